@@ -1,0 +1,444 @@
+Partial Public Class Matrix
+    Inherits System.Windows.Forms.Form
+
+    Private Sub jouer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jouer.Click
+        On Error Resume Next
+        MIDI.jeu = 0
+        MIDI.jeu_rand = 0
+        Randomize()
+        ' The step interval is 10 ms per tempo unit, so a larger value plays slower. A value of 50
+        ' gives 500 ms per step.
+        Timer1.Interval = 10 * tempo.Value
+        Timer2.Enabled = False
+        Timer1.Enabled = True
+        jouer.Enabled = False
+        arret.Enabled = True
+
+    End Sub
+
+    Private Sub arret_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles arret.Click
+        On Error Resume Next
+        StopMIDINote()
+        Timer2.Enabled = True
+        Timer1.Enabled = False
+
+        ' Stopping returns every step indicator in both rows to Snow.
+        For i = 1 To 16
+            Controls("la" & Format(i, "00")).BackColor = Color.Snow
+            Controls("lb" & Format(i, "00")).BackColor = Color.Snow
+        Next i
+        jouer.Enabled = True
+        arret.Enabled = False
+
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        On Error Resume Next
+
+        MIDI.fin_midi()
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        ' The splash is modal, so nothing below runs until it closes.
+        splash.ShowDialog()
+
+        If eval = 0 Then
+            ouvre.Enabled = False
+            sauve.Enabled = False
+        Else
+            ouvre.Enabled = True
+            sauve.Enabled = True
+        End If
+
+        trad_me()
+        ' These values must be set before the loop below, which copies them into all 256 block and
+        ' layer pairs as their defaults.
+        volume.Value = 63
+        octave.Value = 0
+        boucle.Value = 16
+        longnote.Value = 63
+        pedale.Checked = False
+        vibrato.Value = 0
+
+        MIDI.cur_bloc = 1
+        MIDI.cur_couche = 1
+
+        b01.BackColor = Color.Red
+        c01.BackColor = Color.Red
+
+        init_instr()
+        instrument.Items.Clear()
+        ' The instrument list ends at the first empty name, with at most 500 entries.
+        For i = 1 To 500
+            If MIDI.instru0(i) = "" Then
+                GoTo fin_init
+            Else
+                instrument.Items.Add(MIDI.instru0(i))
+            End If
+        Next i
+
+fin_init:
+        ' If no instrument was listed, this fails and On Error Resume Next skips it, leaving the
+        ' box empty.
+        instrument.Text = instrument.Items(0)
+
+        MIDI.debut_midi()
+        device.Items.Clear()
+        Dim nDevCaps As MIDI.MIDIOUTCAPS
+        device.Items.Add("MIDI Mapper")
+        MIDI.numDevices = MIDI.midiOutGetNumDevs()
+        For i = 0 To MIDI.numDevices - 1
+            MIDI.midiOutGetDevCaps(i, nDevCaps, Len(nDevCaps))
+            device.Items.Add(System.Text.Encoding.Unicode.GetString(nDevCaps.ProductName))
+            ' Listing stops after device index 8, so at most nine devices appear after the mapper.
+            If i = 8 Then GoTo fin_init1
+        Next i
+
+fin_init1:
+        MIDI.curDevice = -1
+        device.Text = device.Items(0)
+
+
+        mode.Items.Clear()
+        mode.Items.Add("0 - Standard")
+        mode.Items.Add("1 - Bounce")
+        mode.Items.Add("2 - Random")
+        mode.Items.Add("3 - Push")
+        mode.Text = mode.Items(0)
+
+        MIDI.jeu_encours = False
+
+
+
+        For i = 1 To 16
+            For j = 1 To 16
+
+                Controls("a" & Format(i, "00") & Format(j, "00")).AllowDrop = True
+                AddHandler Controls("a" & Format(i, "00") & Format(j, "00")).Click, AddressOf a_Click
+
+
+                MIDI.couches(i, j).boucle = boucle.Value
+                MIDI.couches(i, j).instrument = 0
+                MIDI.couches(i, j).longnote = longnote.Value
+                MIDI.couches(i, j).octave = octave.Value
+                MIDI.couches(i, j).volume = volume.Value
+                MIDI.couches(i, j).mode = 0
+                MIDI.couches(i, j).pedale = 0
+                MIDI.couches(i, j).vibrato = 0
+                MIDI.couches(i, j).in_use = 0
+
+                ' Every cell starts unset: all 16×16 steps of each layer are zeroed, and each
+                ' button has an empty Tag.
+                Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.Snow
+                For k = 1 To 16
+                    For l = 1 To 16
+                        MIDI.boutons(i, j, k, l) = 0
+                    Next l
+                Next k
+                Controls("a" & Format(i, "00") & Format(j, "00")).Tag = ""
+            Next j
+
+            AddHandler Controls("b" & Format(i, "00")).Click, AddressOf b_Click
+            AddHandler Controls("c" & Format(i, "00")).Click, AddressOf c_Click
+            Controls("b" & Format(i, "00")).Tag = ""
+            Controls("c" & Format(i, "00")).Tag = ""
+            Controls("b" & Format(i, "00")).BackColor = Color.Snow
+            Controls("c" & Format(i, "00")).BackColor = Color.Snow
+
+
+            Controls("la" & Format(i, "00")).BackColor = Color.Snow
+            Controls("lb" & Format(i, "00")).BackColor = Color.Snow
+
+
+        Next i
+
+        b01.BackColor = Color.Red
+        c01.BackColor = Color.Red
+
+        fichier.Text = ""
+
+    End Sub
+
+    Private Sub device_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles device.SelectedIndexChanged
+        On Error Resume Next
+        ' Item 0 is "MIDI Mapper", so device indices are shifted down by one and the mapper
+        ' becomes -1, the same value Form1_Load starts with.
+        MIDI.curDevice = device.SelectedIndex - 1
+        MIDI.debut_midi()
+    End Sub
+
+
+    Private Sub a_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        Dim i, j As Integer
+        ' Grid cells are named "aRRCC", with the row in characters 2-3 and the column in 4-5. For
+        ' example, "a0312" gives row 3, column 12.
+        i = Val(Mid(sender.name, 2, 2))
+        j = Val(Mid(sender.name, 4, 2))
+
+
+        ' In mode 3 a click only sounds the note. The cell is set, played, then cleared again, so
+        ' the pattern, the tags and in_use stay as they were.
+        If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).mode = 3 Then
+
+
+            ' The cell is set only for the length of the call, so set_midi and PlayMIDINote see
+            ' it; it is cleared just below.
+            MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 1
+
+
+            Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.SteelBlue
+            set_midi(MIDI.cur_bloc, MIDI.cur_couche)
+            ' The note number falls as the row rises: (16 - row) + 44, plus 12 per octave. Row 1
+            ' at octave 0 gives 59 and row 16 gives 44. Row 4 at octave 1 gives 12 + 44 + 12 = 68.
+            PlayMIDINote((16 - i) + 44 + 12 * MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).octave, MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote)
+
+            MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 0
+            Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.Snow
+        Else
+
+            If MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 0 Then
+                MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 1
+                Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.SteelBlue
+                set_midi(MIDI.cur_bloc, MIDI.cur_couche)
+                PlayMIDINote((16 - i) + 44 + 12 * MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).octave, MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote)
+
+            Else
+                MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 0
+                Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.Snow
+            End If
+            Dim z As Integer
+            ' init_aff repaints the grid and returns the number of set cells. A result of 0 means
+            ' the current layer is empty.
+            z = init_aff()
+            If z = 0 Then
+                Controls("b" & Format(MIDI.cur_bloc, "00")).Tag = ""
+                Controls("c" & Format(MIDI.cur_couche, "00")).Tag = ""
+                MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).in_use = 0
+            Else
+                ' A Tag of "1" marks a button as holding notes. b_Click and c_Click read it to
+                ' choose SteelBlue over Snow.
+                Controls("b" & Format(MIDI.cur_bloc, "00")).Tag = "1"
+                Controls("c" & Format(MIDI.cur_couche, "00")).Tag = "1"
+                MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).in_use = 1
+            End If
+            MIDI.jmax = 0
+        End If
+    End Sub
+
+    Private Sub b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        Dim i As Integer
+        For i = 1 To 16
+            If Controls("b" & Format(i, "00")).Tag = "" Then
+                Controls("b" & Format(i, "00")).BackColor = Color.Snow
+            Else
+                Controls("b" & Format(i, "00")).BackColor = Color.SteelBlue
+            End If
+        Next i
+        i = Val(Mid(sender.name, 2, 2))
+        Controls("b" & Format(i, "00")).BackColor = Color.Red
+        MIDI.cur_bloc = i
+        Dim z As Integer
+        z = init_aff()
+        If z = 0 Then
+            Controls("b" & Format(i, "00")).Tag = ""
+        Else
+            Controls("b" & Format(i, "00")).Tag = "1"
+        End If
+        ' Choosing a block changes which layers hold notes, so the layer buttons and the layer's
+        ' controls are refreshed for it.
+        init_c()
+        aff_couche()
+    End Sub
+
+    Private Sub c_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        Dim i As Integer
+        For i = 1 To 16
+            If Controls("c" & Format(i, "00")).Tag = "" Then
+                Controls("c" & Format(i, "00")).BackColor = Color.Snow
+            Else
+                Controls("c" & Format(i, "00")).BackColor = Color.SteelBlue
+            End If
+        Next i
+        i = Val(Mid(sender.name, 2, 2))
+        Controls("c" & Format(i, "00")).BackColor = Color.Red
+        MIDI.cur_couche = i
+        Dim z As Integer
+        z = init_aff()
+        If z = 0 Then
+            Controls("c" & Format(i, "00")).Tag = ""
+            MIDI.couches(MIDI.cur_bloc, i).in_use = 0
+        Else
+            Controls("c" & Format(i, "00")).Tag = "1"
+            MIDI.couches(MIDI.cur_bloc, i).in_use = 1
+        End If
+        ' The block buttons are rescanned because a layer's contents decide whether its block
+        ' shows as used.
+        init_b()
+        aff_couche()
+    End Sub
+
+
+    Public Sub aff_couche()
+        On Error Resume Next
+        ' An instrument index below 0, as SelectedIndex gives when nothing is selected, is raised
+        ' to 0 before it is used as an index.
+        If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument < 0 Then MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = 0
+        boucle.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).boucle
+        instrument.SelectedIndex = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument
+        longnote.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote
+        octave.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).octave
+        volume.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).volume
+        mode.SelectedIndex = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).mode
+        vibrato.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).vibrato
+        ' The pedal is stored as 1 or 0 and shown as a checkbox.
+        If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).pedale = 1 Then
+            pedale.Checked = True
+        Else
+            pedale.Checked = False
+        End If
+    End Sub
+
+    Public Sub init_b()
+        On Error Resume Next
+        Dim encore As Integer
+        For i = 1 To 16
+
+            encore = 0
+            For k = 1 To 16
+                For l = 1 To 16
+                    For j = 1 To 16
+                        If MIDI.boutons(i, j, k, l) = 0 Then
+                        Else
+                            encore = encore + 1
+                            ' One set cell is enough to mark the block, so encore is only ever 0
+                            ' or 1. The scan covers every layer of block i.
+                            GoTo encore_b
+                        End If
+                    Next j
+                Next l
+            Next k
+encore_b:
+            If encore = 0 Then
+                Controls("b" & Format(i, "00")).Tag = ""
+                Controls("b" & Format(i, "00")).BackColor = Color.Snow
+            Else
+                Controls("b" & Format(i, "00")).Tag = "1"
+                Controls("b" & Format(i, "00")).BackColor = Color.SteelBlue
+
+            End If
+        Next i
+        ' The loop above repaints every block button, so the current block is painted red last to
+        ' stay marked.
+        Controls("b" & Format(MIDI.cur_bloc, "00")).BackColor = Color.Red
+    End Sub
+
+    Public Sub init_c()
+        On Error Resume Next
+        Dim encore As Integer
+        For j = 1 To 16
+            encore = 0
+            For k = 1 To 16
+                For l = 1 To 16
+                    If MIDI.boutons(MIDI.cur_bloc, j, k, l) = 0 Then
+                    Else
+                        encore = encore + 1
+                        ' This stops at the first set cell in layer j of the current block, so
+                        ' encore ends as 0 or 1.
+                        GoTo encore_c
+                    End If
+                Next l
+            Next k
+encore_c:
+            If encore = 0 Then
+                Controls("c" & Format(j, "00")).Tag = ""
+                Controls("c" & Format(j, "00")).BackColor = Color.Snow
+                MIDI.couches(MIDI.cur_bloc, j).in_use = 0
+            Else
+                Controls("c" & Format(j, "00")).Tag = "1"
+                Controls("c" & Format(j, "00")).BackColor = Color.SteelBlue
+                MIDI.couches(MIDI.cur_bloc, j).in_use = 1
+            End If
+        Next j
+        ' The current layer is painted red after the loop, which would otherwise leave it
+        ' SteelBlue or Snow.
+        Controls("c" & Format(MIDI.cur_couche, "00")).BackColor = Color.Red
+    End Sub
+
+    Public Function init_aff() As Integer
+        On Error Resume Next
+        init_aff = 0
+        For k = 1 To 16
+            For l = 1 To 16
+                If MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, k, l) = 0 Then
+                    Controls("a" & Format(k, "00") & Format(l, "00")).BackColor = Color.Snow
+                Else
+                    Controls("a" & Format(k, "00") & Format(l, "00")).BackColor = Color.SteelBlue
+                    init_aff = init_aff + 1
+                End If
+            Next l
+        Next k
+    End Function
+
+    Private Sub tempo_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempo.ValueChanged
+        On Error Resume Next
+        Timer1.Interval = 10 * tempo.Value
+    End Sub
+
+    Public Sub init_couche()
+        On Error Resume Next
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).boucle = boucle.Value
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = instrument.SelectedIndex
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote = longnote.Value
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).octave = octave.Value
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).volume = volume.Value
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).vibrato = vibrato.Value
+        ' The mode is read from the first character of the item text, so every mode item must
+        ' begin with its single-digit number, matching the order of the items added in Form1_Load.
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).mode = Val(Mid(mode.Text, 1, 1))
+
+        If pedale.Checked = True Then
+            MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).pedale = 1
+        Else
+            MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).pedale = 0
+        End If
+
+        ' SelectedIndex is -1 when nothing is chosen, and a layer never keeps a negative
+        ' instrument.
+        If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument < 0 Then MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = 0
+    End Sub
+
+    Private Sub volume_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volume.ValueChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub octave_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles octave.ValueChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub boucle_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boucle.ValueChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub longnote_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles longnote.ValueChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+
+    ''' <summary>
+    ''' This is bound to DropDownClosed, not SelectedIndexChanged, so when aff_couche sets
+    ''' SelectedIndex in code, the value is not written back into the layer.
+    ''' </summary>
+    Private Sub instrument_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instrument.DropDownClosed
+        On Error Resume Next
+        init_couche()
+    End Sub
+End Class
