@@ -44,8 +44,7 @@ Partial Public Class Matrix
 
     ''' <summary>
     ''' This is declared with Dim at class level, which makes it Private, unlike the Friend controls
-    ''' above. It has no New, so it is Nothing until some code assigns a list, and calling Add,
-    ''' Remove or Contains before that throws NullReferenceException.
+    ''' above. It holds the note-off messages of the notes that sound, which StopMIDINote sends.
     ''' </summary>
-    Dim NoteOffList As List(Of Integer)
+    Dim NoteOffList As New List(Of Integer)
 End Class

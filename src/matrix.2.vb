@@ -32,14 +32,14 @@ Partial Public Class Matrix
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
 
         MIDI.fin_midi()
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' The splash is modal, so nothing below runs until it closes.
         splash.ShowDialog()
@@ -440,5 +440,119 @@ encore_c:
     Private Sub instrument_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instrument.DropDownClosed
         On Error Resume Next
         init_couche()
+    End Sub
+
+    ' The channel of the layer that set_midi last set up, on which PlayMIDINote plays.
+    Dim canal As Integer
+
+    ''' <summary>
+    ''' Sends the settings of a layer on its own channel, layer j on channel j - 1: program change,
+    ''' volume (control 7), vibrato (control 1, modulation) and sustain (control 64).
+    ''' </summary>
+    Public Sub set_midi(ByVal bloc As Integer, ByVal couche As Integer)
+        On Error Resume Next
+        canal = couche - 1
+        ' The layer keeps the index of the instrument list, which starts at slot 1 of the table,
+        ' and the program change data byte is the 1-based program number less one.
+        MIDI.midiOutShortMsg(MIDI.hMidiOut, &HC0 + canal + 256 * (MIDI.instru2(MIDI.couches(bloc, couche).instrument + 1) - 1))
+        MIDI.midiOutShortMsg(MIDI.hMidiOut, &HB0 + canal + 256 * 7 + 65536 * MIDI.couches(bloc, couche).volume)
+        MIDI.midiOutShortMsg(MIDI.hMidiOut, &HB0 + canal + 256 * 1 + 65536 * MIDI.couches(bloc, couche).vibrato)
+        MIDI.midiOutShortMsg(MIDI.hMidiOut, &HB0 + canal + 256 * 64 + 65536 * 127 * MIDI.couches(bloc, couche).pedale)
+    End Sub
+
+    Public Sub PlayMIDINote(ByVal note As Integer, ByVal force As Integer)
+        On Error Resume Next
+        MIDI.midiOutShortMsg(MIDI.hMidiOut, &H90 + canal + 256 * note + 65536 * force)
+        NoteOffList.Add(&H80 + canal + 256 * note)
+    End Sub
+
+    Public Sub StopMIDINote()
+        On Error Resume Next
+        For Each msg As Integer In NoteOffList
+            MIDI.midiOutShortMsg(MIDI.hMidiOut, msg)
+        Next
+        NoteOffList.Clear()
+    End Sub
+
+    ' Timer2 runs while playback is stopped and releases the notes that a click sounded.
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        On Error Resume Next
+        StopMIDINote()
+    End Sub
+
+    Sub trad_me()
+        On Error Resume Next
+        'changer le language de la fenêtre principale
+        If langue = 0 Then
+            Label1.Text = "Couche"
+            Label2.Text = "Bloc"
+            Label3.Text = "Port MIDI"
+            Label4.Text = "Tempo"
+            Label5.Text = "Mode"
+            Label6.Text = "Remplir"
+            Label7.Text = "Vibrato"
+            Label11.Text = "Instrument"
+            Label12.Text = "Transposer"
+            Label13.Text = "Volume"
+            Label14.Text = "Force"
+            Label15.Text = "Octave"
+            Label16.Text = "Boucle"
+            GroupBox1.Text = "Effacer"
+            GroupBox2.Text = "Couche"
+            GroupBox4.Text = "Général"
+            pedale.Text = "Pédale"
+            alea.Text = "Aléatoire"
+            reset_a.Text = "Tout"
+            reset_b.Text = "Bloc"
+            reset_c.Text = "Couche"
+        End If
+
+        If langue = 1 Then
+            Label1.Text = "Layer"
+            Label2.Text = "Block"
+            Label3.Text = "MIDI Port"
+            Label4.Text = "Tempo"
+            Label5.Text = "Mode"
+            Label6.Text = "Fill"
+            Label7.Text = "Vibrato"
+            Label11.Text = "Instrument"
+            Label12.Text = "Transpose"
+            Label13.Text = "Volume"
+            Label14.Text = "Force"
+            Label15.Text = "Octave"
+            Label16.Text = "Loop"
+            GroupBox1.Text = "Reset"
+            GroupBox2.Text = "Layer"
+            GroupBox4.Text = "General"
+            pedale.Text = "Sustain"
+            alea.Text = "Random"
+            reset_a.Text = "All"
+            reset_b.Text = "Block"
+            reset_c.Text = "Layer"
+        End If
+
+        If langue = 2 Then
+            Label1.Text = "Camada"
+            Label2.Text = "Bloco"
+            Label3.Text = "Porta MIDI"
+            Label4.Text = "Andamento"
+            Label5.Text = "Modo"
+            Label6.Text = "Preencher"
+            Label7.Text = "Vibrato"
+            Label11.Text = "Instrumento"
+            Label12.Text = "Transpor"
+            Label13.Text = "Volume"
+            Label14.Text = "Força"
+            Label15.Text = "Oitava"
+            Label16.Text = "Loop"
+            GroupBox1.Text = "Limpar"
+            GroupBox2.Text = "Camada"
+            GroupBox4.Text = "Geral"
+            pedale.Text = "Sustentar"
+            alea.Text = "Aleatório"
+            reset_a.Text = "Tudo"
+            reset_b.Text = "Bloco"
+            reset_c.Text = "Camada"
+        End If
     End Sub
 End Class
