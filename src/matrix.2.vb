@@ -283,11 +283,17 @@ fin_init1:
     End Sub
 
 
+    ' True while aff_couche shows a layer in the controls.
+    Dim affiche As Boolean
+
     Public Sub aff_couche()
         On Error Resume Next
         ' An instrument index below 0, as SelectedIndex gives when nothing is selected, is raised
         ' to 0 before it is used as an index.
         If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument < 0 Then MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = 0
+        ' Each control set below runs init_couche, which would write all the controls, the others
+        ' still showing the previous layer, into this one; it writes nothing while affiche is set.
+        affiche = True
         boucle.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).boucle
         instrument.SelectedIndex = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument
         longnote.Value = MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote
@@ -301,6 +307,7 @@ fin_init1:
         Else
             pedale.Checked = False
         End If
+        affiche = False
     End Sub
 
     Public Sub init_b()
@@ -391,6 +398,7 @@ encore_c:
 
     Public Sub init_couche()
         On Error Resume Next
+        If affiche Then Exit Sub
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).boucle = boucle.Value
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = instrument.SelectedIndex
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).longnote = longnote.Value
@@ -440,6 +448,102 @@ encore_c:
     Private Sub instrument_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instrument.DropDownClosed
         On Error Resume Next
         init_couche()
+    End Sub
+
+    Private Sub mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mode.SelectedIndexChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub pedale_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pedale.CheckedChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub vibrato_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vibrato.ValueChanged
+        On Error Resume Next
+        init_couche()
+    End Sub
+
+    Private Sub transup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles transup.Click
+        On Error Resume Next
+        transpose(-1)
+    End Sub
+
+    Private Sub transdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles transdown.Click
+        On Error Resume Next
+        transpose(1)
+    End Sub
+
+    ''' <summary>
+    ''' Moves every note of the current layer by sens rows (-1 one row up, a semitone higher; 1 one
+    ''' row down); a note pushed past the top or bottom row comes in at the other edge.
+    ''' </summary>
+    Private Sub transpose(ByVal sens As Integer)
+        On Error Resume Next
+        Dim t(16, 16) As Integer
+        For k = 1 To 16
+            For l = 1 To 16
+                t(((k - 1 + sens + 16) Mod 16) + 1, l) = MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, k, l)
+            Next l
+        Next k
+        For k = 1 To 16
+            For l = 1 To 16
+                MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, k, l) = t(k, l)
+            Next l
+        Next k
+        init_aff()
+    End Sub
+
+    Private Sub alea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles alea.Click
+        On Error Resume Next
+        ' One note on a random row in each column of the loop, in place of what the layer held.
+        efface(MIDI.cur_bloc, MIDI.cur_bloc, MIDI.cur_couche, MIDI.cur_couche)
+        Randomize()
+        For l = 1 To MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).boucle
+            MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, Int(Rnd() * 16) + 1, l) = 1
+        Next l
+        init_aff()
+        Controls("b" & Format(MIDI.cur_bloc, "00")).Tag = "1"
+        Controls("c" & Format(MIDI.cur_couche, "00")).Tag = "1"
+        MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).in_use = 1
+    End Sub
+
+    Private Sub reset_c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reset_c.Click
+        On Error Resume Next
+        efface(MIDI.cur_bloc, MIDI.cur_bloc, MIDI.cur_couche, MIDI.cur_couche)
+    End Sub
+
+    Private Sub reset_b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reset_b.Click
+        On Error Resume Next
+        efface(MIDI.cur_bloc, MIDI.cur_bloc, 1, 16)
+    End Sub
+
+    Private Sub reset_a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reset_a.Click
+        On Error Resume Next
+        efface(1, 16, 1, 16)
+    End Sub
+
+    ''' <summary>
+    ''' Clears the notes of blocks bloc1 to bloc2, layers couche1 to couche2, and repaints the grid,
+    ''' the layer and the block buttons. The layers keep their settings.
+    ''' </summary>
+    Private Sub efface(ByVal bloc1 As Integer, ByVal bloc2 As Integer, ByVal couche1 As Integer, ByVal couche2 As Integer)
+        On Error Resume Next
+        For i = bloc1 To bloc2
+            For j = couche1 To couche2
+                For k = 1 To 16
+                    For l = 1 To 16
+                        MIDI.boutons(i, j, k, l) = 0
+                    Next l
+                Next k
+                MIDI.couches(i, j).in_use = 0
+            Next j
+        Next i
+        init_aff()
+        init_c()
+        init_b()
+        MIDI.jmax = 0
     End Sub
 
     ' The channel of the layer that set_midi last set up, on which PlayMIDINote plays.
