@@ -546,6 +546,90 @@ encore_c:
         MIDI.jmax = 0
     End Sub
 
+    Private Sub sauve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sauve.Click
+        On Error Resume Next
+        If sfd.ShowDialog() = DialogResult.OK Then sauve_fichier(sfd.FileName)
+    End Sub
+
+    Private Sub ouvre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ouvre.Click
+        On Error Resume Next
+        If ofd.ShowDialog() = DialogResult.OK Then ouvre_fichier(ofd.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the tempo, then for every block and layer a line of its settings and the 16 lines of
+    ''' its cells.
+    ''' </summary>
+    Friend Sub sauve_fichier(ByVal nom As String)
+        On Error Resume Next
+        Dim ligne(15) As Object
+        FileOpen(1, nom, OpenMode.Output)
+        WriteLine(1, tempo.Value)
+        For i = 1 To 16
+            For j = 1 To 16
+                With MIDI.couches(i, j)
+                    WriteLine(1, .boucle, .instrument, .longnote, .octave, .volume, .mode, .pedale, .vibrato)
+                End With
+                For k = 1 To 16
+                    For l = 1 To 16
+                        ligne(l - 1) = MIDI.boutons(i, j, k, l)
+                    Next l
+                    WriteLine(1, ligne)
+                Next k
+            Next j
+        Next i
+        FileClose(1)
+        fichier.Text = nom
+    End Sub
+
+    ''' <summary>
+    ''' Reads back what sauve_fichier wrote and shows it.
+    ''' </summary>
+    Friend Sub ouvre_fichier(ByVal nom As String)
+        On Error Resume Next
+        Dim t As Integer
+        FileOpen(1, nom, OpenMode.Input)
+        Input(1, t)
+        tempo.Value = t
+        For i = 1 To 16
+            For j = 1 To 16
+                Input(1, MIDI.couches(i, j).boucle)
+                Input(1, MIDI.couches(i, j).instrument)
+                Input(1, MIDI.couches(i, j).longnote)
+                Input(1, MIDI.couches(i, j).octave)
+                Input(1, MIDI.couches(i, j).volume)
+                Input(1, MIDI.couches(i, j).mode)
+                Input(1, MIDI.couches(i, j).pedale)
+                Input(1, MIDI.couches(i, j).vibrato)
+                For k = 1 To 16
+                    For l = 1 To 16
+                        Input(1, MIDI.boutons(i, j, k, l))
+                    Next l
+                Next k
+            Next j
+        Next i
+        FileClose(1)
+        init_aff()
+        init_c()
+        init_b()
+        aff_couche()
+        MIDI.jmax = 0
+        fichier.Text = nom
+    End Sub
+
+    Private Sub fin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fin.Click
+        On Error Resume Next
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        On Error Resume Next
+        splash.ShowDialog()
+        ouvre.Enabled = (eval <> 0)
+        sauve.Enabled = (eval <> 0)
+        trad_me()
+    End Sub
+
     ' The channel of the layer that set_midi last set up, on which PlayMIDINote plays.
     Dim canal As Integer
 

@@ -1,31 +1,43 @@
-' What the tests share: the main window opened as the program opens it, behind the splash, and
-' the lines that the winmm stand-in writes.
+' What the tests share: the main window opened as the program opens it, behind the splash, the
+' modal windows answered, and the lines that the winmm stand-in writes.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Outils
     Private ReadOnly fichierJournal As String = IO.Path.Combine(IO.Path.GetTempPath(), "zalnovo-tests-winmm.log")
-    Private actionSplash As Action(Of splash)
+    Private actionModale As Action(Of Form)
 
     ''' <summary>
-    ''' Shows a new main window; its Load shows the splash, which quits through Enter once
+    ''' Shows a new main window; its Load shows the splash, which closes through Enter once
     ''' surSplash, if given, has done its work on it.
     ''' </summary>
-    Function Ouvre(Optional ByVal surSplash As Action(Of splash) = Nothing) As Matrix
+    Function Ouvre(Optional ByVal surSplash As Action(Of Form) = Nothing) As Matrix
         Environment.SetEnvironmentVariable("WINMM_LOG", fichierJournal)
-        actionSplash = surSplash
-        AddHandler Application.Idle, AddressOf FermeSplash
         Dim m As New Matrix
-        m.Show()
-        RemoveHandler Application.Idle, AddressOf FermeSplash
+        AvecModale(AddressOf m.Show, surSplash)
         Return m
     End Function
 
-    Private Sub FermeSplash(ByVal sender As Object, ByVal e As EventArgs)
-        For Each s As splash In Application.OpenForms.OfType(Of splash)().ToList()
-            If s.Visible Then
-                If actionSplash IsNot Nothing Then actionSplash(s)
-                actionSplash = Nothing
-                s.Button1.PerformClick()
+    ''' <summary>
+    ''' Runs quoi; the modal window that it opens gets surModale, then closes: a splash through its
+    ''' Enter button, any other window (a file dialog) with Cancel.
+    ''' </summary>
+    Sub AvecModale(ByVal quoi As Action, Optional ByVal surModale As Action(Of Form) = Nothing)
+        actionModale = surModale
+        AddHandler Application.Idle, AddressOf RepondModale
+        quoi()
+        RemoveHandler Application.Idle, AddressOf RepondModale
+    End Sub
+
+    Private Sub RepondModale(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible Then
+                If actionModale IsNot Nothing Then actionModale(f)
+                actionModale = Nothing
+                If TypeOf f Is splash Then
+                    CType(f, splash).Button1.PerformClick()
+                Else
+                    f.DialogResult = DialogResult.Cancel
+                End If
             End If
         Next
     End Sub

@@ -25,7 +25,8 @@ Public Class SplashTests
 
     <Fact>
     Sub Les_drapeaux_traduisent_le_splash_ecrivent_langue_prm_et_la_fenetre_suit()
-        Dim m = Ouvre(Sub(s)
+        Dim m = Ouvre(Sub(f)
+                          Dim s = CType(f, splash)
                           Declenche(s.ln_0, "OnClick")
                           Assert.Equal("Acheter", s.Button2.Text)
                           Assert.Equal("0", Trim(IO.File.ReadAllText(IO.Path.Combine(dossier, "langue.prm"))))
