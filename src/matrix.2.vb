@@ -32,6 +32,68 @@ Partial Public Class Matrix
 
     End Sub
 
+    ''' <summary>
+    ''' Plays one step. Blocks 1 to jmax play in turn as a song, 16 steps each; each layer of the
+    ''' playing block plays the column that its mode gives within its loop.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        On Error Resume Next
+        If MIDI.jeu_encours Then Exit Sub
+        MIDI.jeu_encours = True
+        StopMIDINote()
+
+        ' jmax is set back to 0 by an edit: the last block that holds notes is looked for again.
+        If MIDI.jmax = 0 Then
+            MIDI.jmax = 1
+            For i = 1 To 16
+                For j = 1 To 16
+                    For k = 1 To 16
+                        For l = 1 To 16
+                            If MIDI.boutons(i, j, k, l) <> 0 Then MIDI.jmax = i
+                        Next l
+                    Next k
+                Next j
+            Next i
+        End If
+
+        Dim bloc, pas, col, boucle_c As Integer
+        bloc = (MIDI.jeu \ 16) Mod MIDI.jmax + 1
+        ' The step within the block, from 0.
+        pas = MIDI.jeu Mod 16
+        MIDI.jeu_rand = Int(Rnd() * 16) + 1
+        For j = 1 To 16
+            boucle_c = MIDI.couches(bloc, j).boucle
+            ' Mode 3 (Push) plays nothing.
+            col = 0
+            Select Case MIDI.couches(bloc, j).mode
+                Case 0
+                    col = pas Mod boucle_c + 1
+                Case 1
+                    ' 1 up to the end of the loop, then back down to 2.
+                    col = pas Mod Math.Max(1, 2 * (boucle_c - 1)) + 1
+                    If col > boucle_c Then col = 2 * boucle_c - col
+                Case 2
+                    col = (MIDI.jeu_rand - 1) Mod boucle_c + 1
+            End Select
+            If col > 0 Then
+                For k = 1 To 16
+                    If MIDI.boutons(bloc, j, k, col) <> 0 Then
+                        set_midi(bloc, j)
+                        PlayMIDINote((16 - k) + 44 + 12 * MIDI.couches(bloc, j).octave, MIDI.couches(bloc, j).longnote)
+                    End If
+                Next k
+            End If
+        Next j
+
+        ' la lights the step, lb the block.
+        For i = 1 To 16
+            Controls("la" & Format(i, "00")).BackColor = If(i = pas + 1, Color.Red, Color.Snow)
+            Controls("lb" & Format(i, "00")).BackColor = If(i = bloc, Color.Red, Color.Snow)
+        Next i
+        MIDI.jeu = MIDI.jeu + 1
+        MIDI.jeu_encours = False
+    End Sub
+
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
 
