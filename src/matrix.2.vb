@@ -276,7 +276,8 @@ fin_init1:
             ' the current layer is empty.
             z = init_aff()
             If z = 0 Then
-                Controls("b" & Format(MIDI.cur_bloc, "00")).Tag = ""
+                ' The block may still hold notes in its other layers, so init_b rescans it.
+                init_b()
                 Controls("c" & Format(MIDI.cur_couche, "00")).Tag = ""
                 MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).in_use = 0
             Else
@@ -306,7 +307,7 @@ fin_init1:
         Dim z As Integer
         z = init_aff()
         If z = 0 Then
-            Controls("b" & Format(i, "00")).Tag = ""
+            init_b()
         Else
             Controls("b" & Format(i, "00")).Tag = "1"
         End If
