@@ -94,14 +94,14 @@ Partial Public Class Matrix
         MIDI.jeu_encours = False
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Matrix_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
 
         MIDI.fin_midi()
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Matrix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' The splash is modal, so nothing below runs until it closes.
         splash.ShowDialog()
@@ -226,7 +226,7 @@ fin_init1:
     Private Sub device_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles device.SelectedIndexChanged
         On Error Resume Next
         ' Item 0 is "MIDI Mapper", so device indices are shifted down by one and the mapper
-        ' becomes -1, the same value Form1_Load starts with.
+        ' becomes -1, the same value Matrix_Load starts with.
         MIDI.curDevice = device.SelectedIndex - 1
         MIDI.debut_midi()
     End Sub
@@ -469,7 +469,7 @@ encore_c:
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).volume = volume.Value
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).vibrato = vibrato.Value
         ' The mode is read from the first character of the item text, so every mode item must
-        ' begin with its single-digit number, matching the order of the items added in Form1_Load.
+        ' begin with its single-digit number, matching the order of the items added in Matrix_Load.
         MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).mode = Val(Mid(mode.Text, 1, 1))
 
         If pedale.Checked = True Then
