@@ -454,7 +454,7 @@ encore_c:
         Next k
     End Function
 
-    Private Sub tempo_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempo.ValueChanged
+    Private Sub tempo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempo.ValueChanged
         On Error Resume Next
         Timer1.Interval = 10 * tempo.Value
     End Sub
@@ -483,22 +483,22 @@ encore_c:
         If MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument < 0 Then MIDI.couches(MIDI.cur_bloc, MIDI.cur_couche).instrument = 0
     End Sub
 
-    Private Sub volume_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volume.ValueChanged
+    Private Sub volume_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volume.ValueChanged
         On Error Resume Next
         init_couche()
     End Sub
 
-    Private Sub octave_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles octave.ValueChanged
+    Private Sub octave_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles octave.ValueChanged
         On Error Resume Next
         init_couche()
     End Sub
 
-    Private Sub boucle_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boucle.ValueChanged
+    Private Sub boucle_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boucle.ValueChanged
         On Error Resume Next
         init_couche()
     End Sub
 
-    Private Sub longnote_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles longnote.ValueChanged
+    Private Sub longnote_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles longnote.ValueChanged
         On Error Resume Next
         init_couche()
     End Sub
@@ -508,7 +508,7 @@ encore_c:
     ''' This is bound to DropDownClosed, not SelectedIndexChanged, so when aff_couche sets
     ''' SelectedIndex in code, the value is not written back into the layer.
     ''' </summary>
-    Private Sub instrument_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instrument.DropDownClosed
+    Private Sub instrument_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instrument.DropDownClosed
         On Error Resume Next
         init_couche()
     End Sub
@@ -523,7 +523,7 @@ encore_c:
         init_couche()
     End Sub
 
-    Private Sub vibrato_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vibrato.ValueChanged
+    Private Sub vibrato_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vibrato.ValueChanged
         On Error Resume Next
         init_couche()
     End Sub
