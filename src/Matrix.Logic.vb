@@ -271,11 +271,9 @@ fin_init1:
                 MIDI.boutons(MIDI.cur_bloc, MIDI.cur_couche, i, j) = 0
                 Controls("a" & Format(i, "00") & Format(j, "00")).BackColor = Color.Snow
             End If
-            Dim z As Integer
             ' init_aff repaints the grid and returns the number of set cells. A result of 0 means
             ' the current layer is empty.
-            z = init_aff()
-            If z = 0 Then
+            If init_aff() = 0 Then
                 ' The block may still hold notes in its other layers, so init_b rescans it.
                 init_b()
                 Controls("c" & Format(MIDI.cur_couche, "00")).Tag = ""
@@ -304,9 +302,7 @@ fin_init1:
         i = Val(Mid(sender.name, 2, 2))
         Controls("b" & Format(i, "00")).BackColor = Color.Red
         MIDI.cur_bloc = i
-        Dim z As Integer
-        z = init_aff()
-        If z = 0 Then
+        If init_aff() = 0 Then
             init_b()
         Else
             Controls("b" & Format(i, "00")).Tag = "1"
@@ -330,9 +326,7 @@ fin_init1:
         i = Val(Mid(sender.name, 2, 2))
         Controls("c" & Format(i, "00")).BackColor = Color.Red
         MIDI.cur_couche = i
-        Dim z As Integer
-        z = init_aff()
-        If z = 0 Then
+        If init_aff() = 0 Then
             Controls("c" & Format(i, "00")).Tag = ""
             MIDI.couches(MIDI.cur_bloc, i).in_use = 0
         Else
