@@ -249,15 +249,11 @@ Public Class splash
 
     Private Sub email_sup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles email_sup.Click
         On Error Resume Next
-        Dim webemail As String = ""
-        webemail = "mailto:support@vendor.example"
-        WebEmailOpen(webemail)
+        WebEmailOpen("mailto:support@vendor.example")
     End Sub
     Private Sub site_web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles site_web.Click
         On Error Resume Next
-        Dim webemail As String = ""
-        webemail = "http://www.vendor.example"
-        WebEmailOpen(webemail)
+        WebEmailOpen("http://www.vendor.example")
     End Sub
     Sub trad_me()
         On Error Resume Next
